@@ -430,6 +430,9 @@ namespace JalveVex.Windows.Forms.Magnetic
 								((MagneticButtonBase)c).Checked=false;
 					}
 				}
+				// Like a standard button, hand DialogResult to the form, which closes a modal dialog.
+				Form form=FindForm();
+				if(form!=null) form.DialogResult=DialogResult;
 				base.OnClick (e);
 			}
 		}

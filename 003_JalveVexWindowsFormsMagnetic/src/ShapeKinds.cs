@@ -30,6 +30,30 @@ namespace JalveVex.Windows.Forms.Magnetic
 		RightTriangle,
 
 		Octagon,
-		Parallelogram
+		Parallelogram,
+
+		Star4,
+		Star5,
+		Star6,
+		Star8,
+		Heart,
+		Lightning,
+		Lens,
+		Pin,
+		Hexogon,
+		Hexogon2,
+		Octogon2,
+		RoundTriangle,
+		Weel,
+		Trapezia,
+		Prism,
+		House,
+		Donut,
+
+		Round = Ellipse,
+		RoundRectangle = RoundedRectangle,
+		ArrowLeft = LeftArrow,
+		ArrowRight = RightArrow,
+		Octogon = Octagon
 	}
 }

@@ -1,7 +1,9 @@
 namespace JalveVex.Windows.Forms.Magnetic
 {
+	using System;
 	using System.Drawing;
 	using System.ComponentModel;
+	using System.ComponentModel.Design.Serialization;
 	using System.Windows.Forms.Design;
 
 	/// <summary>
@@ -87,6 +89,52 @@ namespace JalveVex.Windows.Forms.Magnetic
 			{
 				highlightColor = value;
 			}
+		}
+	}
+
+	/// <summary>
+	/// Expands a Text3D into its four values in the property grid, and lets the designer write it
+	/// as a call to the four-value constructor.
+	/// </summary>
+	public class Text3DConverter : TypeConverter
+	{
+		public override bool CanConvertTo(ITypeDescriptorContext context, Type destinationType)
+		{
+			if (destinationType == typeof(InstanceDescriptor))
+				return true;
+			return base.CanConvertTo(context, destinationType);
+		}
+
+		public override object ConvertTo(ITypeDescriptorContext context, System.Globalization.CultureInfo culture, object value, Type destinationType)
+		{
+			if (destinationType == typeof(InstanceDescriptor) && value is Text3D)
+			{
+				Text3D t = (Text3D)value;
+				System.Reflection.ConstructorInfo ctor = typeof(Text3D).GetConstructor(new Type[] { typeof(bool), typeof(bool), typeof(Color), typeof(Color) });
+				return new InstanceDescriptor(ctor, new object[] { t.Shadow, t.Highlight, t.ShadowColor, t.HighlightColor });
+			}
+			return base.ConvertTo(context, culture, value, destinationType);
+		}
+
+		public override bool GetCreateInstanceSupported(ITypeDescriptorContext context)
+		{
+			return true;
+		}
+
+		public override object CreateInstance(ITypeDescriptorContext context, System.Collections.IDictionary propertyValues)
+		{
+			return new Text3D((bool)propertyValues["Shadow"], (bool)propertyValues["Highlight"],
+				(Color)propertyValues["ShadowColor"], (Color)propertyValues["HighlightColor"]);
+		}
+
+		public override PropertyDescriptorCollection GetProperties(ITypeDescriptorContext context, object value, Attribute[] attributes)
+		{
+			return TypeDescriptor.GetProperties(typeof(Text3D), attributes);
+		}
+
+		public override bool GetPropertiesSupported(ITypeDescriptorContext context)
+		{
+			return true;
 		}
 	}
 }

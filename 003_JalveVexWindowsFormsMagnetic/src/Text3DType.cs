@@ -13,13 +13,25 @@ namespace JalveVex.Windows.Forms.Magnetic
 		DoubleRaised, 
 		DoubleLowered,
 		FrameRaised, 
-		FrameLowered
+		FrameLowered,
+		Z,
+		Tab,
+		Vertical,
+		Horizontal,
+		Etched,
+		Real,
+		RaisedInner,
+		BumpInner,
+		Box
 	}
 
 	public enum RadioButtonStyle
 	{ 
 		Static, 
-		UpDown 
+		UpDown,
+		SingleState,
+		Flat,
+		Diamond
 	}
 
 	/// <summary>
@@ -28,7 +40,8 @@ namespace JalveVex.Windows.Forms.Magnetic
 	public enum FlatStyle3D
 	{ 
 		Normal, 
-		Flat 
+		Flat,
+		NoBorder
 	}
 
 	/// <summary>
@@ -38,20 +51,27 @@ namespace JalveVex.Windows.Forms.Magnetic
 	{ 
 		Normal, 
 		CheckBox, 
-		RadioButton 
+		RadioButton,
+		AutoCheck = RadioButton,
+		Switch = CheckBox
 	}
 
 	public enum ButtonFaceStyle
 	{ 
 		Flat, 
 		Gradient, 
-		Gradient3D 
+		Gradient3D,
+		Color = Flat,
+		Angular = Gradient
 	}
 
 	public enum PanelMarkerStyle
 	{ 
 		None, 
 		Arrow,
-		PlusMinus 
+		PlusMinus,
+		FourCorners,
+		Center,
+		Round
 	}
 }
