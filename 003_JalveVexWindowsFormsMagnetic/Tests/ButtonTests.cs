@@ -24,8 +24,6 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 			return button;
 		}
 
-		static int Drawn(Control c) => Nag.Count(Nag.Paint(c), p => p.ToArgb() != Color.White.ToArgb());
-
 		/// <summary>The property grid's side of the About property: it shows the editor's form modally.</summary>
 		class Grid : ITypeDescriptorContext, IWindowsFormsEditorService
 		{
@@ -58,14 +56,14 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 			foreach (var kind in Kinds)
 			{
 				MagneticButtonBase button = Make(kind);
-				Assert.True(Drawn(button) > 0, button.GetType().Name);
+				Assert.True(Nag.Drawn(button) > 0, button.GetType().Name);
 				if (!(button is ShapeButtonBase shaped)) continue;
 				foreach (FlatStyle3D flat in Enum.GetValues(typeof(FlatStyle3D)))
 					foreach (ButtonFaceStyle face in Enum.GetValues(typeof(ButtonFaceStyle)))
 					{
 						shaped.FlatStyle = flat;
 						shaped.FaceStyle = face;
-						Assert.True(Drawn(button) > 0, button.GetType().Name + " " + flat + " " + face);
+						Assert.True(Nag.Drawn(button) > 0, button.GetType().Name + " " + flat + " " + face);
 					}
 			}
 		}

@@ -57,6 +57,8 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 			return b;
 		}
 
+		public static int Drawn(Control c) => Count(Paint(c), p => p.ToArgb() != Color.White.ToArgb());
+
 		public static int Count(Bitmap b, Func<Color, bool> match)
 		{
 			int n = 0;

@@ -21,7 +21,7 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 				Nag.Click(panel, 13, 10);
 				Assert.True(panel.IsCollapsed);
 				Assert.Equal(20, panel.Height);
-				Assert.True(Nag.Count(Nag.Paint(panel), c => c.ToArgb() != Color.White.ToArgb()) > 0);
+				Assert.True(Nag.Drawn(panel) > 0);
 				Nag.Click(panel, 13, 10);
 				Assert.False(panel.IsCollapsed);
 				Assert.Equal(new Size(180, 120), panel.Size);
