@@ -121,6 +121,8 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 				button.ImageList = list;
 				button.ImageIndex = 1;
 				Assert.True(greens() == 0, button.GetType().Name);
+				button.ImageIndex = -1;
+				Assert.True(greens() == 0, button.GetType().Name + " no image");
 				button.ImageIndex = 0;
 				Assert.True(greens() > 100, button.GetType().Name + " ImageList");
 				button.ImageList = null;
@@ -138,6 +140,16 @@ namespace JalveVex.Windows.Forms.Magnetic.Tests
 			form.Controls.Add(button);
 			Nag.Click(button, 10, 10);
 			Assert.Equal(DialogResult.Cancel, form.DialogResult);
+		}
+
+		[Fact]
+		public void ADesignerSavesPressShadowDepthOnlyWhenItDiffersFromTheInitialValue()
+		{
+			ShadowButton button = Make(() => new ShadowButton());
+			PropertyDescriptor depth = TypeDescriptor.GetProperties(button)["PressShadowDepth"];
+			Assert.False(depth.ShouldSerializeValue(button));
+			button.PressShadowDepth = 5;
+			Assert.True(depth.ShouldSerializeValue(button));
 		}
 	}
 }

@@ -112,7 +112,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 				offset+=Image.Size.Width+2;
 			}
 			else
-				if ((ImageList!=null) && (ImageIndex<ImageList.Images.Count))
+				if ((ImageList!=null) && (ImageIndex>=0) && (ImageIndex<ImageList.Images.Count))
 			{
 				int x=0;
 				int y=Height/2-ImageList.ImageSize.Height/2;
@@ -133,6 +133,8 @@ namespace JalveVex.Windows.Forms.Magnetic
 			else
 				brush=new SolidBrush(ForeColor);
 			Painter.PaintText3D(g,Text,this.Text3D,Font,brush,captionRect,sf);
+			brush.Dispose();
+			sf.Dispose();
 
 			//draw select
 			DrawSelect(g);

@@ -346,7 +346,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 				offset+=Image.Size.Width/2;
 			}
 			else
-				if ((imageList!=null) && (this.imageIndex<this.imageList.Images.Count))
+				if ((imageList!=null) && (this.imageIndex>=0) && (this.imageIndex<this.imageList.Images.Count))
 			{
 				int x=captionRect.X+captionRect.Width/2-imageList.ImageSize.Width/2
 					- (int)strSize.Width/2;
@@ -357,7 +357,9 @@ namespace JalveVex.Windows.Forms.Magnetic
 
 			//add offset to captionRext and draw text
 			captionRect.X+=offset;
-			Painter.PaintText3D(g,Text,this.Text3D,Font,new SolidBrush(ForeColor),captionRect,sf);
+			using (Brush brush=new SolidBrush(ForeColor))
+				Painter.PaintText3D(g,Text,this.Text3D,Font,brush,captionRect,sf);
+			sf.Dispose();
 		}
 
 		protected void DrawSelect(Graphics g)
@@ -373,6 +375,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 				p.Width=1;
 				p.DashStyle=System.Drawing.Drawing2D.DashStyle.Dot;
 				g.DrawRectangle(p,rc);
+				p.Dispose();
 			}
 		}
 

@@ -83,7 +83,8 @@ namespace JalveVex.Windows.Forms.Magnetic
 			if (Text != string.Empty)
 			{
 				int captionLeft = GetCaptionLeftMargin() + 4;
-				g.DrawString(Text, Font, new SolidBrush(ForeColor), captionLeft, 2);
+				using (Brush brush = new SolidBrush(ForeColor))
+					g.DrawString(Text, Font, brush, captionLeft, 2);
 			}
 			if (AllowCollapse)
 			{

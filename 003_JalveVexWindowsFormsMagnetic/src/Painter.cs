@@ -13,12 +13,14 @@ namespace JalveVex.Windows.Forms.Magnetic
 				// The shadow is drawn first at a 2-pixel offset and the highlight at 1 pixel, so
 				// each later pass covers the earlier one and the main text ends on top.
 				Rectangle shRect = new Rectangle(new Point(txtRect.X + 2, txtRect.Y + 2), txtRect.Size);
-				g.DrawString(text, font, new SolidBrush(text3D.ShadowColor), shRect, format);
+				using (Brush shadowBrush = new SolidBrush(text3D.ShadowColor))
+					g.DrawString(text, font, shadowBrush, shRect, format);
 			}
 			if (text3D.Highlight)
 			{
 				Rectangle hlRect = new Rectangle(new Point(txtRect.X + 1, txtRect.Y + 1), txtRect.Size);
-				g.DrawString(text, font, new SolidBrush(text3D.HighlightColor), hlRect, format);
+				using (Brush highlightBrush = new SolidBrush(text3D.HighlightColor))
+					g.DrawString(text, font, highlightBrush, hlRect, format);
 			}
 			// The main text is always drawn, whatever the Shadow and Highlight flags are.
 			g.DrawString(text, font, brush, txtRect, format);
@@ -147,24 +149,26 @@ namespace JalveVex.Windows.Forms.Magnetic
 
 		public static void DrawShape(Graphics g, Rectangle rect, ShapeKinds shape, Pen pen)
 		{
-			GraphicsPath path = ShapeGenerator.GenerateShape(shape, rect);
-			g.DrawPath(pen, path);
+			using (GraphicsPath path = ShapeGenerator.GenerateShape(shape, rect))
+				g.DrawPath(pen, path);
 		}
 
 		public static void DrawShape(Graphics g, Rectangle rect, ShapeKinds shape, Color color)
 		{
-			DrawShape(g, rect, shape, new Pen(color));
+			using (Pen pen = new Pen(color))
+				DrawShape(g, rect, shape, pen);
 		}
 
 		public static void FillShape(Graphics g, Rectangle rect, ShapeKinds shape, Brush brush)
 		{
-			GraphicsPath path = ShapeGenerator.GenerateShape(shape, rect);
-			g.FillPath(brush, path);
+			using (GraphicsPath path = ShapeGenerator.GenerateShape(shape, rect))
+				g.FillPath(brush, path);
 		}
 
 		public static void FillShape(Graphics g, Rectangle rect, ShapeKinds shape, Color color)
 		{
-			FillShape(g, rect, shape, new SolidBrush(color));
+			using (Brush brush = new SolidBrush(color))
+				FillShape(g, rect, shape, brush);
 		}
 
 		public static void FillShapeGradient(Graphics g, Rectangle rect, ShapeKinds shape, Color color, bool invert)
@@ -175,6 +179,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 			else
 				gradientBrush = new LinearGradientBrush(rect, color, ScaleColor(color, 0.6f), LinearGradientMode.Vertical);
 			Painter.FillShape(g, rect, shape, gradientBrush);
+			gradientBrush.Dispose();
 		}
 
 		public static void FillShape3D(Graphics g, Rectangle rect, ShapeKinds shape, Color color, bool invert)
@@ -203,12 +208,14 @@ namespace JalveVex.Windows.Forms.Magnetic
 			ShapeKinds friend = ShapeKinds.Rectangle;
 			if (ShapeKinds.Ellipse == shape)
 				friend = ShapeKinds.Ellipse;
-			GraphicsPath path = ShapeGenerator.GenerateShape(friend, toRect);
-			PathGradientBrush roundBrush = new PathGradientBrush(path);
-			roundBrush.CenterColor = color;
-			// The edge colour is the base colour at half brightness.
-			roundBrush.SurroundColors = new Color[] { ScaleColor(color, 0.5f) };
-			FillShape(g, rect, shape, roundBrush);
+			using (GraphicsPath path = ShapeGenerator.GenerateShape(friend, toRect))
+			using (PathGradientBrush roundBrush = new PathGradientBrush(path))
+			{
+				roundBrush.CenterColor = color;
+				// The edge colour is the base colour at half brightness.
+				roundBrush.SurroundColors = new Color[] { ScaleColor(color, 0.5f) };
+				FillShape(g, rect, shape, roundBrush);
+			}
 		}
 
 		public static void FillShapeButton(Graphics g, Rectangle rect, ButtonFaceStyle style, ShapeKinds shape, Color color, bool invert)

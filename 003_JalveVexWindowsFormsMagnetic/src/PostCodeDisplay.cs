@@ -86,17 +86,19 @@ namespace JalveVex.Windows.Forms.Magnetic
 		private void PaintDigit(Graphics g, PointF pos, Segments digit)
 		{
 			int val = (int)digit;
-			for (int i = 0; i < 9; i++)
+			// The width is fixed at 2 here; SegmentThickness and SegmentSpace do not affect
+			// drawing.
+			using (Pen pen = new Pen(activeColor, 2))
+			using (Pen dash = new Pen(inactiveColor))
 			{
-				// The width is fixed at 2 here; SegmentThickness and SegmentSpace do not affect
-				// drawing.
-				Pen pen = new Pen(activeColor, 2);
 				pen.LineJoin = LineJoin.Round;
-				Pen dash = new Pen(inactiveColor);
 				dash.DashStyle = DashStyle.Dot;
-				Pen current = (val & 1) == 1 ? pen : dash;
-				PaintSegment(g, pos, current, i);
-				val >>= 1;
+				for (int i = 0; i < 9; i++)
+				{
+					Pen current = (val & 1) == 1 ? pen : dash;
+					PaintSegment(g, pos, current, i);
+					val >>= 1;
+				}
 			}
 		}
 

@@ -105,6 +105,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 					// Clipping to the unshifted shape trims the shifted face, so it cannot spill
 					// past the right and bottom edges.
 					g.SetClip(p);
+					p.Dispose();
 
 					// draw
 					m.X += pushDepth; m.Y += pushDepth; //displacement rectangle	

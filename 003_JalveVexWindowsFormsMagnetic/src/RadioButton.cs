@@ -186,13 +186,15 @@ namespace JalveVex.Windows.Forms.Magnetic
 				// centre; it only appears in the raised position.
 				if(!Pressed) //если не нажата кнопка, тогда рисуем линию чтоб имитировать перемещение кнопки.
 				{
-					// Each Pen made here is passed straight to DrawLine and never disposed.
-					g.DrawLine(new Pen(Color.DarkGray, 1), up.Left + up.Width / 2, up.Top + up.Height / 2, 
-						down.Left + down.Width / 2, down.Top + down.Height / 2);
-					g.DrawLine(new Pen(Color.DarkGray, 1), up.Left + up.Width / 2, up.Top + up.Height / 2, 
-						down.Left + down.Width / 2 - 1, down.Top + down.Height / 2 - 1);
-					g.DrawLine(new Pen(Color.DarkGray, 1), up.Left + up.Width / 2, up.Top + up.Height / 2, 
-						down.Left + down.Width / 2 + 1, down.Top + down.Height / 2 + 1);
+					using (Pen stalk = new Pen(Color.DarkGray, 1))
+					{
+						g.DrawLine(stalk, up.Left + up.Width / 2, up.Top + up.Height / 2, 
+							down.Left + down.Width / 2, down.Top + down.Height / 2);
+						g.DrawLine(stalk, up.Left + up.Width / 2, up.Top + up.Height / 2, 
+							down.Left + down.Width / 2 - 1, down.Top + down.Height / 2 - 1);
+						g.DrawLine(stalk, up.Left + up.Width / 2, up.Top + up.Height / 2, 
+							down.Left + down.Width / 2 + 1, down.Top + down.Height / 2 + 1);
+					}
 				}
 
 				Painter.FillShape3D(g, down, PinShape, PinColor,false);
@@ -247,7 +249,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 				startPosition += Image.Size.Width + 2;
 			}
 			else
-				if(ImageList != null && ImageIndex < ImageList.Images.Count)
+				if(ImageList != null && ImageIndex >= 0 && ImageIndex < ImageList.Images.Count)
 			{
 				int xImage = startPosition;
 				int yImage = Height/2 - ImageList.ImageSize.Height/2;  
@@ -258,7 +260,9 @@ namespace JalveVex.Windows.Forms.Magnetic
 			// The text box spans the full height and the rest of the width; LineAlignment Center
 			// centres the text vertically.
 			Rectangle rt = new Rectangle(startPosition, 0, Width - startPosition, Height);
-			Painter.PaintText3D(g, Text, Text3D, Font, new SolidBrush(ForeColor), rt, format);
+			using (Brush brush = new SolidBrush(ForeColor))
+				Painter.PaintText3D(g, Text, Text3D, Font, brush, rt, format);
+			format.Dispose();
 
 			// DrawSelect is called whatever FlatStyle is set, unlike the other buttons, which call
 			// it only for Flat.

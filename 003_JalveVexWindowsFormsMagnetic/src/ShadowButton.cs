@@ -55,7 +55,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 		/// <summary>
 		/// Gets and sets the depth of the shadow for press state.
 		/// </summary>
-		[Category("Appearance"), Description("Gets and sets the depth of the shadow for press state."), DefaultValue(5)]
+		[Category("Appearance"), Description("Gets and sets the depth of the shadow for press state."), DefaultValue(3)]
 		public int PressShadowDepth
 		{
 			get {return pressShadowDepth;}

@@ -27,6 +27,7 @@ namespace JalveVex.Windows.Forms.Magnetic
 			// e.Value must be a ShapeKinds value, or the cast throws.
 			path = ShapeGenerator.GenerateShape( (ShapeKinds)e.Value, r );
 			e.Graphics.FillPath( Brushes.Yellow, path );
+			path.Dispose();
 		}
 
 	}
