@@ -5,6 +5,6 @@ cd "$(dirname "$0")"
 dotnet build Magnetic.sln
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-  003_JalveVexWindowsFormsMagnetic/Tests/bin/Debug/net48/JalveVex.Windows.Forms.Magnetic.Tests.dll \
-  001_MagneticControlsDemo/Tests/bin/Debug/net48/MagneticControlsDemo.Tests.dll \
-  002_MagneticTransparencyDemo/Tests/bin/Debug/net48/MagneticTransparencyDemo.Tests.dll
+  JalveVex.Windows.Forms.Magnetic.Tests/bin/Debug/net48/JalveVex.Windows.Forms.Magnetic.Tests.dll \
+  MagneticControlsDemo.Tests/bin/Debug/net48/MagneticControlsDemo.Tests.dll \
+  MagneticTransparencyDemo.Tests/bin/Debug/net48/MagneticTransparencyDemo.Tests.dll
