@@ -1,3 +1,8 @@
+' Declares the controls of a Windows Forms window as fields: tab pages, magnetic panels, one plain
+' panel, and buttons of four library classes (Shape3DButton, ShadowButton, Push3DButton and
+' ShapeButton). Every field is Friend WithEvents, so any code in the assembly can reach the
+' control, and a Handles clause on a field binds to whatever object the field holds. No field gets
+' a value here, so each is Nothing until an instance is assigned.
 ' Declares the fields of the demo's main window, which is a Form. Each field holds one control: an
 ' image list, a tab control with its pages, and styled buttons, panels, group boxes and radio
 ' buttons from the JalveVex.Windows.Forms.Magnetic library. Every field is Friend WithEvents, so a

@@ -1,6 +1,5 @@
-' Declares eight magnetic radio buttons as event-capable fields of the partial form, runs the
-' designer setup from the constructor, and frees the component container when the form is
-' disposed.
+' Runs the designer setup from the form's constructor, and frees the component container when
+' the form is disposed.
 Imports JalveVex.Windows.Forms.Magnetic
 
 Partial Public Class Form1
