@@ -163,7 +163,7 @@ Partial Public Class Form1 : Inherits System.Windows.Forms.Form
         '
         'Round3DButton9
         '
-        Me.Round3DButton9.Font = New System.Drawing.Font("Arial", 24.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Round3DButton9.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Round3DButton9.ForeColor = System.Drawing.Color.DarkCyan
         Me.Round3DButton9.Location = New System.Drawing.Point(8, 24)
         Me.Round3DButton9.Name = "Round3DButton9"

@@ -7,8 +7,8 @@ Partial Public Class Form1
         'RadioButton18
         '
         Me.RadioButton18.PinColor = System.Drawing.Color.LawnGreen
-        Me.RadioButton18.PinShape = CType(15, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton18.Shape = CType(15, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton18.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightTriangle
+        Me.RadioButton18.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightTriangle
         Me.RadioButton18.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton18.TabIndex = 1
         Me.RadioButton18.Text = "Case 2"
@@ -22,8 +22,8 @@ Partial Public Class Form1
         Me.RadioButton19.Location = New System.Drawing.Point(8, 24)
         Me.RadioButton19.Name = "RadioButton19"
         Me.RadioButton19.PinColor = System.Drawing.Color.LawnGreen
-        Me.RadioButton19.PinShape = CType(15, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton19.Shape = CType(15, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton19.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightTriangle
+        Me.RadioButton19.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightTriangle
         Me.RadioButton19.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton19.TabIndex = 0
         Me.RadioButton19.Text = "Case 1"
@@ -46,8 +46,8 @@ Partial Public Class Form1
         Me.RadioButton14.Location = New System.Drawing.Point(8, 72)
         Me.RadioButton14.Name = "RadioButton14"
         Me.RadioButton14.PinColor = System.Drawing.Color.LightSalmon
-        Me.RadioButton14.PinShape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton14.Shape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton14.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
+        Me.RadioButton14.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
         Me.RadioButton14.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton14.TabIndex = 2
         Me.RadioButton14.Text = "Case 3"
@@ -59,8 +59,8 @@ Partial Public Class Form1
         Me.RadioButton15.Location = New System.Drawing.Point(8, 48)
         Me.RadioButton15.Name = "RadioButton15"
         Me.RadioButton15.PinColor = System.Drawing.Color.LightSalmon
-        Me.RadioButton15.PinShape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton15.Shape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton15.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
+        Me.RadioButton15.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
         Me.RadioButton15.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton15.TabIndex = 1
         Me.RadioButton15.Text = "Case 2"
@@ -73,8 +73,8 @@ Partial Public Class Form1
         Me.RadioButton16.Location = New System.Drawing.Point(8, 24)
         Me.RadioButton16.Name = "RadioButton16"
         Me.RadioButton16.PinColor = System.Drawing.Color.LightSalmon
-        Me.RadioButton16.PinShape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton16.Shape = CType(3, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton16.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
+        Me.RadioButton16.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.Diamond
         Me.RadioButton16.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton16.TabIndex = 0
         Me.RadioButton16.Text = "Case 1"
@@ -99,8 +99,8 @@ Partial Public Class Form1
         Me.RadioButton11.Location = New System.Drawing.Point(8, 72)
         Me.RadioButton11.Name = "RadioButton11"
         Me.RadioButton11.PinColor = System.Drawing.Color.LightSkyBlue
-        Me.RadioButton11.PinShape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton11.Shape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton11.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
+        Me.RadioButton11.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
         Me.RadioButton11.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton11.TabIndex = 2
         Me.RadioButton11.Text = "Case 3"
@@ -113,8 +113,8 @@ Partial Public Class Form1
         Me.RadioButton12.Location = New System.Drawing.Point(8, 48)
         Me.RadioButton12.Name = "RadioButton12"
         Me.RadioButton12.PinColor = System.Drawing.Color.LightSkyBlue
-        Me.RadioButton12.PinShape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton12.Shape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton12.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
+        Me.RadioButton12.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
         Me.RadioButton12.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton12.TabIndex = 1
         Me.RadioButton12.Text = "Case 2"
@@ -128,8 +128,8 @@ Partial Public Class Form1
         Me.RadioButton13.Location = New System.Drawing.Point(8, 24)
         Me.RadioButton13.Name = "RadioButton13"
         Me.RadioButton13.PinColor = System.Drawing.Color.LightSkyBlue
-        Me.RadioButton13.PinShape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
-        Me.RadioButton13.Shape = CType(7, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.RadioButton13.PinShape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
+        Me.RadioButton13.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RightArrow
         Me.RadioButton13.Size = New System.Drawing.Size(96, 24)
         Me.RadioButton13.TabIndex = 0
         Me.RadioButton13.Text = "Case 1"
@@ -242,7 +242,7 @@ Partial Public Class Form1
         Me.Shape3DButton6.Location = New System.Drawing.Point(480, 16)
         Me.Shape3DButton6.Name = "Shape3DButton6"
         Me.Shape3DButton6.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton6.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton6.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton6.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton6.TabIndex = 5
         Me.Shape3DButton6.Text = "Radio Buttons"
@@ -258,7 +258,7 @@ Partial Public Class Form1
         Me.Shape3DButton5.Location = New System.Drawing.Point(384, 16)
         Me.Shape3DButton5.Name = "Shape3DButton5"
         Me.Shape3DButton5.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton5.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton5.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton5.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton5.TabIndex = 4
         Me.Shape3DButton5.Text = "Shadow Buttons"
@@ -274,7 +274,7 @@ Partial Public Class Form1
         Me.Shape3DButton4.Location = New System.Drawing.Point(288, 16)
         Me.Shape3DButton4.Name = "Shape3DButton4"
         Me.Shape3DButton4.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton4.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton4.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton4.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton4.TabIndex = 3
         Me.Shape3DButton4.Text = "Flat Buttons"
@@ -290,7 +290,7 @@ Partial Public Class Form1
         Me.Shape3DButton3.Location = New System.Drawing.Point(192, 16)
         Me.Shape3DButton3.Name = "Shape3DButton3"
         Me.Shape3DButton3.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton3.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton3.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton3.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton3.TabIndex = 2
         Me.Shape3DButton3.Text = "3D Buttons"
@@ -306,7 +306,7 @@ Partial Public Class Form1
         Me.Shape3DButton2.Location = New System.Drawing.Point(96, 16)
         Me.Shape3DButton2.Name = "Shape3DButton2"
         Me.Shape3DButton2.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton2.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton2.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton2.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton2.TabIndex = 1
         Me.Shape3DButton2.Text = "Panels"
@@ -323,7 +323,7 @@ Partial Public Class Form1
         Me.Shape3DButton1.Location = New System.Drawing.Point(0, 16)
         Me.Shape3DButton1.Name = "Shape3DButton1"
         Me.Shape3DButton1.PressedColor = System.Drawing.Color.LemonChiffon
-        Me.Shape3DButton1.Shape = CType(1, JalveVex.Windows.Forms.Magnetic.ShapeKinds)
+        Me.Shape3DButton1.Shape = JalveVex.Windows.Forms.Magnetic.ShapeKinds.RoundedRectangle
         Me.Shape3DButton1.Size = New System.Drawing.Size(96, 24)
         Me.Shape3DButton1.TabIndex = 0
         Me.Shape3DButton1.Text = "Summary"
