@@ -97,8 +97,7 @@ internal class AboutForm : System.Windows.Forms.Form
 			this.label5 = new System.Windows.Forms.Label();
 			this.labelButton1 = new LabelButton();
 			this.linkLabel1 = new System.Windows.Forms.LinkLabel();
-			this
-				.SuspendLayout();
+			this.SuspendLayout();
 			// 
 			// label2
 			// 
@@ -138,7 +137,7 @@ internal class AboutForm : System.Windows.Forms.Form
 			// 
 			// labelButton1
 			// 
-			this.labelButton1.Font = new System.Drawing.Font("Arial", 18F, ((System.Drawing.FontStyle)((System.Drawing.FontStyle.Bold | System.Drawing.FontStyle.Italic))), System.Drawing.GraphicsUnit.Point, ((System.Byte)(204)));
+			this.labelButton1.Font = new System.Drawing.Font("Arial", 18F, System.Drawing.FontStyle.Bold | System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, ((System.Byte)(204)));
 			this.labelButton1.ForeColor = System.Drawing.Color.Brown;
 			this.labelButton1.Location = new System.Drawing.Point(8, 8);
 			this.labelButton1.Name = "labelButton1";
@@ -173,8 +172,7 @@ internal class AboutForm : System.Windows.Forms.Form
 			this.MaximizeBox = false;
 			this.Name = "AboutForm";
 			this.Text = "Magnetic Controls Suite";
-			this
-				.ResumeLayout(false);
+			this.ResumeLayout(false);
 
 		}
 		#endregion

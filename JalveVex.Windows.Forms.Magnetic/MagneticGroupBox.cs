@@ -113,16 +113,16 @@ namespace JalveVex.Windows.Forms.Magnetic
 				int captionLeft = GetCaptionLeftMargin();
 				int captionRight = GetCaptionRightMargin(g);
 				int captionBottom = GetCaptionHeight();
-				int capHeightAbs;
-				// With a double line the caption line drops 2 px and a second line is drawn dlDy
-				// (4) px above it, so the pair straddles the caption middle; caption height 20
-				// gives lines at y=12 and y=8 instead of one at y=10.
-				int dlDy = 4;
+				int captionLineY;
+				// With a double line the caption line drops 2 px and a second line is drawn
+				// doubleLineGap (4) px above it, so the pair straddles the caption middle; caption
+				// height 20 gives lines at y=12 and y=8 instead of one at y=10.
+				int doubleLineGap = 4;
 				if (doubleLine)
-					capHeightAbs = captionBottom / 2 + 2;
+					captionLineY = captionBottom / 2 + 2;
 				else
-					capHeightAbs = captionBottom / 2;
-				p0.Y += capHeightAbs;
+					captionLineY = captionBottom / 2;
+				p0.Y += captionLineY;
 				Pen raised = SystemPens.ControlLightLight;
 				Pen lowered = SystemPens.ControlDark;
 				Pen penl = Pens.Black;
@@ -172,8 +172,8 @@ namespace JalveVex.Windows.Forms.Magnetic
 				g.DrawLine(penl, p0.X + captionRight, p0.Y, p1.X, p0.Y);
 				if (doubleLine)
 				{
-					g.DrawLine(penl, p0.X, p0.Y - dlDy, p0.X + captionLeft, p0.Y - dlDy);
-					g.DrawLine(penl, p0.X + captionRight, p0.Y - dlDy, p1.X, p0.Y - dlDy);
+					g.DrawLine(penl, p0.X, p0.Y - doubleLineGap, p0.X + captionLeft, p0.Y - doubleLineGap);
+					g.DrawLine(penl, p0.X + captionRight, p0.Y - doubleLineGap, p1.X, p0.Y - doubleLineGap);
 				}
 
 				// When collapsed, only the top line(s) are drawn.
@@ -208,8 +208,8 @@ namespace JalveVex.Windows.Forms.Magnetic
 					}
 					if (doubleLine)
 					{
-						g.DrawLine(penl, p0.X, p0.Y - dlDy, p0.X + captionLeft, p0.Y - dlDy);
-						g.DrawLine(penl, p0.X + captionRight, p0.Y - dlDy, p1.X, p0.Y - dlDy);
+						g.DrawLine(penl, p0.X, p0.Y - doubleLineGap, p0.X + captionLeft, p0.Y - doubleLineGap);
+						g.DrawLine(penl, p0.X + captionRight, p0.Y - doubleLineGap, p1.X, p0.Y - doubleLineGap);
 					}
 				}
 			}

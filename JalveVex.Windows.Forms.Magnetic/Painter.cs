@@ -184,31 +184,30 @@ namespace JalveVex.Windows.Forms.Magnetic
 
 		public static void FillShape3D(Graphics g, Rectangle rect, ShapeKinds shape, Color color, bool invert)
 		{
-			Rectangle pathRect = rect;
-			Rectangle toRect = pathRect;
+			Rectangle gradientRect = rect;
 			if (invert)
 			{
 				// The gradient path is offset up and left and enlarged. With invert, a width of
 				// 100 gives X-20 and a width of 200; otherwise X-60 and a width of 185. This moves
 				// the bright centre and so the apparent light source.
-				toRect.X -= (int)(toRect.Width * 0.2f);
-				toRect.Y -= (int)(toRect.Height * 0.2f);
-				toRect.Height = (int)(toRect.Height * 2.0f);
-				toRect.Width = (int)(toRect.Width * 2.0f);
+				gradientRect.X -= (int)(gradientRect.Width * 0.2f);
+				gradientRect.Y -= (int)(gradientRect.Height * 0.2f);
+				gradientRect.Height = (int)(gradientRect.Height * 2.0f);
+				gradientRect.Width = (int)(gradientRect.Width * 2.0f);
 			}
 			else
 			{
-				toRect.X -= (int)(toRect.Width * 0.6f);
-				toRect.Y -= (int)(toRect.Height * 0.6f);
-				toRect.Height = (int)(toRect.Height * 1.85f);
-				toRect.Width = (int)(toRect.Width * 1.85f);
+				gradientRect.X -= (int)(gradientRect.Width * 0.6f);
+				gradientRect.Y -= (int)(gradientRect.Height * 0.6f);
+				gradientRect.Height = (int)(gradientRect.Height * 1.85f);
+				gradientRect.Width = (int)(gradientRect.Width * 1.85f);
 			}
 			// The gradient path is an ellipse only for ellipse shapes. Every other shape uses a
 			// rectangle path, which is then clipped by filling the real shape.
-			ShapeKinds friend = ShapeKinds.Rectangle;
+			ShapeKinds pathShape = ShapeKinds.Rectangle;
 			if (ShapeKinds.Ellipse == shape)
-				friend = ShapeKinds.Ellipse;
-			using (GraphicsPath path = ShapeGenerator.GenerateShape(friend, toRect))
+				pathShape = ShapeKinds.Ellipse;
+			using (GraphicsPath path = ShapeGenerator.GenerateShape(pathShape, gradientRect))
 			using (PathGradientBrush roundBrush = new PathGradientBrush(path))
 			{
 				roundBrush.CenterColor = color;

@@ -62,20 +62,20 @@ namespace JalveVex.Windows.Forms.Magnetic
 
 		private void PaintSegment(Graphics g, PointF pos, Pen p, int segment)
 		{
-			// hDiv2 is half of DigitHeight, so y + 2 * hDiv2 is the bottom edge. Cases 7 and 8 are
-			// the diagonals in the upper and lower halves.
-			float x = pos.X, y = pos.Y, w = digitWidth, hDiv2 = digitHeight / 2f;
+			// halfHeight is half of DigitHeight, so y + 2 * halfHeight is the bottom edge. Cases 7
+			// and 8 are the diagonals in the upper and lower halves.
+			float x = pos.X, y = pos.Y, w = digitWidth, halfHeight = digitHeight / 2f;
 			switch (segment) 
 			{
 				case 0: g.DrawLine(p, x, y, x + w, y); break;
-				case 1: g.DrawLine(p, x, y + 2 * hDiv2, x + w, y + 2 * hDiv2); break;
-				case 2: g.DrawLine(p, x, y, x, y + hDiv2); break;
-				case 3: g.DrawLine(p, x + w, y, x + w, y + hDiv2); break;
-				case 4: g.DrawLine(p, x, y + hDiv2, x, y + 2 * hDiv2); break;
-				case 5: g.DrawLine(p, x + w, y + hDiv2, x + w, y + 2 * hDiv2); break;
-				case 6: g.DrawLine(p, x, y + hDiv2, x + w, y + hDiv2); break;
-				case 7: g.DrawLine(p, x + w, y, x, y + hDiv2); break;
-				case 8: g.DrawLine(p, x + w, y + hDiv2, x, y + 2 * hDiv2); break;
+				case 1: g.DrawLine(p, x, y + 2 * halfHeight, x + w, y + 2 * halfHeight); break;
+				case 2: g.DrawLine(p, x, y, x, y + halfHeight); break;
+				case 3: g.DrawLine(p, x + w, y, x + w, y + halfHeight); break;
+				case 4: g.DrawLine(p, x, y + halfHeight, x, y + 2 * halfHeight); break;
+				case 5: g.DrawLine(p, x + w, y + halfHeight, x + w, y + 2 * halfHeight); break;
+				case 6: g.DrawLine(p, x, y + halfHeight, x + w, y + halfHeight); break;
+				case 7: g.DrawLine(p, x + w, y, x, y + halfHeight); break;
+				case 8: g.DrawLine(p, x + w, y + halfHeight, x, y + 2 * halfHeight); break;
 			}
 		}
 		
@@ -275,9 +275,9 @@ namespace JalveVex.Windows.Forms.Magnetic
 		{
 			if (destinationType == typeof(string))
 			{
-				PostCodeDisplay ptd = (PostCodeDisplay)value;
+				PostCodeDisplay display = (PostCodeDisplay)value;
 				// The designer shows the object as width x height, for example "12x24".
-				return ptd.DigitWidth.ToString() + 'x' + ptd.DigitHeight.ToString();
+				return display.DigitWidth.ToString() + 'x' + display.DigitHeight.ToString();
 			}
 			else
 				return base.ConvertTo(context, culture, value, destinationType);
@@ -294,26 +294,26 @@ namespace JalveVex.Windows.Forms.Magnetic
 		/// </summary>
 		public override object CreateInstance(ITypeDescriptorContext context, System.Collections.IDictionary propertyValues)
 		{
-			PostCodeDisplay ptd = new PostCodeDisplay();
+			PostCodeDisplay display = new PostCodeDisplay();
 			
 			if (propertyValues.Contains("DigitWidth"))
-				ptd.DigitWidth = (int)propertyValues["DigitWidth"];
+				display.DigitWidth = (int)propertyValues["DigitWidth"];
 			if (propertyValues.Contains("DigitHeight"))
-				ptd.DigitHeight = (int)propertyValues["DigitHeight"];
+				display.DigitHeight = (int)propertyValues["DigitHeight"];
 			if (propertyValues.Contains("DigitSpace"))
-				ptd.DigitSpace = (int)propertyValues["DigitSpace"];
+				display.DigitSpace = (int)propertyValues["DigitSpace"];
 			if (propertyValues.Contains("SegmentSpace"))
-				ptd.SegmentSpace = (int)propertyValues["SegmentSpace"];
+				display.SegmentSpace = (int)propertyValues["SegmentSpace"];
 			if (propertyValues.Contains("SegmentThickness"))
-				ptd.SegmentThickness = (int)propertyValues["SegmentThickness"];
+				display.SegmentThickness = (int)propertyValues["SegmentThickness"];
 			if (propertyValues.Contains("ActiveColor"))
-				ptd.ActiveColor = (Color)propertyValues["ActiveColor"];
+				display.ActiveColor = (Color)propertyValues["ActiveColor"];
 			if (propertyValues.Contains("InactiveColor"))
-				ptd.InactiveColor = (Color)propertyValues["InactiveColor"];
+				display.InactiveColor = (Color)propertyValues["InactiveColor"];
 			if (propertyValues.Contains("AntiAlias"))
-				ptd.AntiAlias = (bool)propertyValues["AntiAlias"];
+				display.AntiAlias = (bool)propertyValues["AntiAlias"];
 
-			return ptd;
+			return display;
 		}
 
 		public override PropertyDescriptorCollection GetProperties(ITypeDescriptorContext context, object value, Attribute[] attributes)

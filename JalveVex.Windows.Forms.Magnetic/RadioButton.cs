@@ -154,14 +154,14 @@ namespace JalveVex.Windows.Forms.Magnetic
 		/// <param name="rect">Rectangle where the mark is draw.</param>
 		private void DrawMark(Graphics g, Rectangle rect)
 		{
-			//Size of pin.
-			int wKub = 10;
-			int hKub = 8;
+			//Sizes of the mark and of the pin.
+			int markSize = 10;
+			int pinSize = 8;
 			
 			//rectangle that specifies button's mark rectangle
-			Rectangle up = new Rectangle(rect.Right - wKub, rect.Top, wKub, wKub);
+			Rectangle up = new Rectangle(rect.Right - markSize, rect.Top, markSize, markSize);
 			//rectangle that specifies pin's rectangle
-			Rectangle down = new Rectangle(rect.Left, rect.Top + hKub, hKub, hKub);
+			Rectangle down = new Rectangle(rect.Left, rect.Top + pinSize, pinSize, pinSize);
 			
 			if(Pressed)
 			{

@@ -187,23 +187,23 @@ namespace JalveVex.Windows.Forms.Magnetic
 			Rectangle s = DisplayRectangle;
 			s.Width -= 1; s.Height -= 1;
 			
-			Rectangle tmp1 = s;
+			Rectangle faceRect = s;
 			// The face is smaller than the control by shadowDepth, leaving room for the shadow at
 			// the bottom right; 95x39 with depth 5 gives a 90x34 face.
-			tmp1.Width -= shadowDepth; tmp1.Height -= shadowDepth;
+			faceRect.Width -= shadowDepth; faceRect.Height -= shadowDepth;
 
-			Rectangle tmp2 = tmp1;
+			Rectangle shadowRect = faceRect;
 			// The shadow is the same size as the face, shifted down and right by shadowDepth; with
 			// depth 5 it sits at (5,5).
-			tmp2.X += shadowDepth; tmp2.Y += shadowDepth;
+			shadowRect.X += shadowDepth; shadowRect.Y += shadowDepth;
 
 			if(Pressed)
 			{
 				// When pressed, the face moves toward the shadow by pressShadowDepth; the defaults
 				// 3 and 5 leave a 2-pixel strip of shadow showing. A value equal to shadowDepth
 				// covers the shadow completely.
-				tmp1.X += pressShadowDepth; 
-				tmp1.Y += pressShadowDepth;
+				faceRect.X += pressShadowDepth; 
+				faceRect.Y += pressShadowDepth;
 			}
 
 			//soft edges
@@ -214,12 +214,12 @@ namespace JalveVex.Windows.Forms.Magnetic
 			if(FlatStyle == FlatStyle3D.Normal || Highlighted)// если 3д button face, или при выборе
 			{
 				// Draw the shadow first so the face is painted over it.
-				DrawShadow(g, tmp2);
-				DrawShape(g, tmp1, false);
+				DrawShadow(g, shadowRect);
+				DrawShape(g, faceRect, false);
 			}
 					
 			// The caption follows the face rectangle, so it moves when the button is pressed.
-			DrawCaption(g, tmp1);
+			DrawCaption(g, faceRect);
 
 			g.SmoothingMode = SmoothingMode.Default;
 			if(FlatStyle == FlatStyle3D.Flat) DrawSelect(g);

@@ -48,37 +48,37 @@ namespace JalveVex.Windows.Forms.Magnetic
 
 		protected void Draw( Graphics g, Rectangle r )
 		{
-			Rectangle	r1, r2;
+			Rectangle	outerRect, innerRect;
 			GraphicsContainer	con;
 
-			r1 = DisplayRectangle;
+			outerRect = DisplayRectangle;
 			// Shrink by one pixel so the right and bottom outline edges land inside the control
 			// instead of being clipped.
-			r1.Width--;
-			r1.Height--;
-			r2 = r1;
+			outerRect.Width--;
+			outerRect.Height--;
+			innerRect = outerRect;
 			// Inset by borderWidth on every side for the pressed face; a width of 5 on a 100x40
 			// control gives a 89x29 inner rectangle at (5,5).
-			r2.X += borderWidth;
-			r2.Y += borderWidth;
-			r2.Width -= borderWidth * 2;
-			r2.Height -= borderWidth * 2;
+			innerRect.X += borderWidth;
+			innerRect.Y += borderWidth;
+			innerRect.Width -= borderWidth * 2;
+			innerRect.Height -= borderWidth * 2;
 
 			con = g.BeginContainer();
 			g.SmoothingMode = SmoothingMode.AntiAlias;
 			// Flat style draws no face at rest; it shows only while pressed or highlighted.
 			if ( FlatStyle == FlatStyle3D.Normal || Pressed || Highlighted )
 			{
-				Painter.FillShapeButton( g, r1, FaceStyle, Shape, GetColor(), false );
-				Painter.DrawShape( g, r1, Shape, GetBorderColor() );
+				Painter.FillShapeButton( g, outerRect, FaceStyle, Shape, GetColor(), false );
+				Painter.DrawShape( g, outerRect, Shape, GetBorderColor() );
 			}
 
 			if ( Pressed )
 			{
-				Painter.FillShapeButton( g, r2, FaceStyle, Shape, GetColor(), true );
+				Painter.FillShapeButton( g, innerRect, FaceStyle, Shape, GetColor(), true );
 				// Outline is redrawn on the outer rectangle because the inner fill replaces the
 				// look of the border area.
-				Painter.DrawShape( g, r1, Shape, GetBorderColor() );
+				Painter.DrawShape( g, outerRect, Shape, GetBorderColor() );
 			}
 
 			// Caption is drawn after the container ends, so it does not use the antialiasing set
@@ -88,11 +88,11 @@ namespace JalveVex.Windows.Forms.Magnetic
 			if ( Pressed )
 			{
 				// Shift the caption two pixels down and right so the text appears pushed in.
-				r2.X += 2;
-				r2.Y += 2;
+				innerRect.X += 2;
+				innerRect.Y += 2;
 			}
 
-			DrawCaption( g, r2 );
+			DrawCaption( g, innerRect );
 
 			if ( FlatStyle == FlatStyle3D.Flat )
 				DrawSelect( g );
